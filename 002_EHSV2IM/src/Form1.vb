@@ -42,6 +42,7 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Label10.Hide()
+        TrackLength = 100
 
 
     End Sub
