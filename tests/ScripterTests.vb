@@ -172,13 +172,53 @@ Public Class ScripterTests
         f.Close()
     End Sub
 
+    ''' <summary>
+    ''' Puts a launcher with the given text (or none) where Mono looks for the InterMore add-on's
+    ''' Windows path, moving aside what was there, and puts that back when disposed.
+    ''' </summary>
+    Private Class AddOnInstall
+        Implements IDisposable
+        Private Const Installed As String = "/Program Files/TalvoVio Productions/Easy Halo Scripter V2/Add-Ons/InterMore Add-On/EHSV2+IM+.exe"
+        Private Const Aside As String = Installed & ".before"
+
+        Public Sub New(ByVal launcher As String)
+            If File.Exists(Installed) Then File.Move(Installed, Aside)
+            If launcher Is Nothing Then Return
+            Directory.CreateDirectory(Path.GetDirectoryName(Installed))
+            File.WriteAllText(Installed, launcher)
+            Diagnostics.Process.Start("chmod", "+x """ & Installed & """").WaitForExit()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            File.Delete(Installed)
+            If File.Exists(Aside) Then File.Move(Aside, Installed)
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub AddOnStartsTheInstalledInterMoreAndTheDialogCloses()
+        Dim started As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Using New AddOnInstall("#!/bin/sh" & vbLf & "echo started > '" & started & "'" & vbLf)
+            Dim f As Form8 = Shown(Of Form8)()
+            f.Button16.PerformClick()
+            Assert.True(f.IsDisposed)
+            Dim until As Date = Now.AddSeconds(10)
+            While Not File.Exists(started) And Now < until
+                Threading.Thread.Sleep(10)
+            End While
+            Assert.True(File.Exists(started))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AddOnThatIsNotInstalledThrowsAndTheDialogStaysOpen()
-        Dim f As Form8 = Shown(Of Form8)()
-        Assert.ThrowsAny(Of Exception)(Sub() f.Button16.PerformClick())
-        Assert.False(f.IsDisposed)
-        Assert.True(f.Visible)
-        f.Close()
+        Using New AddOnInstall(Nothing)
+            Dim f As Form8 = Shown(Of Form8)()
+            Assert.ThrowsAny(Of Exception)(Sub() f.Button16.PerformClick())
+            Assert.False(f.IsDisposed)
+            Assert.True(f.Visible)
+            f.Close()
+        End Using
     End Sub
 
     <Theory>
