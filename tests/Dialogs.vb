@@ -43,4 +43,19 @@ Friend Class Dialogs
         Environment.CurrentDirectory = dir
         Return dir
     End Function
+
+    ''' <summary>Writes an sh script that runs body at file and makes it executable.</summary>
+    Public Shared Sub WriteProgram(ByVal file As String, ByVal body As String)
+        IO.File.WriteAllText(file, "#!/bin/sh" & vbLf & body & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & file & """").WaitForExit()
+    End Sub
+
+    ''' <summary>Waits up to 10 seconds for a program started in the background to write file.</summary>
+    Public Shared Function Appears(ByVal file As String) As Boolean
+        Dim until As Date = Now.AddSeconds(10)
+        While Not IO.File.Exists(file) And Now < until
+            Threading.Thread.Sleep(10)
+        End While
+        Return IO.File.Exists(file)
+    End Function
 End Class

@@ -41,8 +41,7 @@ Public Class SP33DtoolTests
     ''' <summary>Puts a program named EHSV2SP33Dtool first on PATH that copies the batch file it runs.</summary>
     Private Shared Function RecordingStarts() As String
         Dim dir As String = Dialogs.InNewFolder()
-        File.WriteAllText(Path.Combine(dir, "EHSV2SP33Dtool"), "#!/bin/sh" & vbLf & "cp EHSV2SP33Dtool.bat started" & vbLf)
-        Diagnostics.Process.Start("chmod", "+x EHSV2SP33Dtool").WaitForExit()
+        Dialogs.WriteProgram(Path.Combine(dir, "EHSV2SP33Dtool"), "cp EHSV2SP33Dtool.bat started")
         Environment.SetEnvironmentVariable("PATH", dir & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         Return Path.Combine(dir, "started")
     End Function
@@ -58,10 +57,7 @@ Public Class SP33DtoolTests
         f.TextBox3.Text = third
         f.Button1.PerformClick()
         Assert.Equal(line, File.ReadAllText("EHSV2SP33Dtool.bat"))
-        For i As Integer = 1 To 100
-            If File.Exists(started) Then Exit For
-            Threading.Thread.Sleep(50)
-        Next
+        Dialogs.Appears(started)
         Assert.Equal(line, File.ReadAllText(started))
         f.Close()
     End Sub

@@ -173,7 +173,7 @@ Public Class ScripterTests
     End Sub
 
     ''' <summary>
-    ''' Puts a launcher with the given text (or none) where Mono looks for the InterMore add-on's
+    ''' Puts a launcher running the given commands (or none) where Mono looks for the InterMore add-on's
     ''' Windows path, moving aside what was there, and puts that back when disposed.
     ''' </summary>
     Private Class AddOnInstall
@@ -185,8 +185,7 @@ Public Class ScripterTests
             If File.Exists(Installed) Then File.Move(Installed, Aside)
             If launcher Is Nothing Then Return
             Directory.CreateDirectory(Path.GetDirectoryName(Installed))
-            File.WriteAllText(Installed, launcher)
-            Diagnostics.Process.Start("chmod", "+x """ & Installed & """").WaitForExit()
+            Dialogs.WriteProgram(Installed, launcher)
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
@@ -198,15 +197,11 @@ Public Class ScripterTests
     <Fact>
     Public Sub AddOnStartsTheInstalledInterMoreAndTheDialogCloses()
         Dim started As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Using New AddOnInstall("#!/bin/sh" & vbLf & "echo started > '" & started & "'" & vbLf)
+        Using New AddOnInstall("echo started > '" & started & "'")
             Dim f As Form8 = Shown(Of Form8)()
             f.Button16.PerformClick()
             Assert.True(f.IsDisposed)
-            Dim until As Date = Now.AddSeconds(10)
-            While Not File.Exists(started) And Now < until
-                Threading.Thread.Sleep(10)
-            End While
-            Assert.True(File.Exists(started))
+            Assert.True(Dialogs.Appears(started))
         End Using
     End Sub
 
