@@ -15,6 +15,7 @@ Public Class SP33DtoolTests
     <InlineData("HUD-Messages", True, "Scenario:", Nothing, False)>
     <InlineData("Import-Device-Defaults", True, "SaveGame:", Nothing, False)>
     <InlineData("Bitmaps", True, Nothing, Nothing, False)>
+    <InlineData("Physics", True, Nothing, Nothing, False)>
     Public Sub ChoosingACommandShowsItsFields(ByVal command As String, ByVal directory As Boolean, ByVal second As String, ByVal third As String, ByVal zeroDot As Boolean)
         Dim f As Form1 = Shown(If(command = "Lightmaps", "Merge-Scenery", "Lightmaps"))
         f.ComboBox1.SelectedItem = command
@@ -28,13 +29,14 @@ Public Class SP33DtoolTests
     End Sub
 
     <Fact>
-    Public Sub BrowseOpensAtTheHaloDataFolderAndKeepsItOnCancel()
+    Public Sub BrowseOpensAtTheHaloDataFolderAndKeepsTheTypedPathOnCancel()
         Dim f As Form1 = Shown("Bitmaps")
+        f.TextBox1.Text = "C:\data"
         Dim openedAt As String = Nothing
         Dim d As New Dialogs(Sub(dialog) openedAt = f.FolderBrowserDialog1.SelectedPath)
         f.Button2.PerformClick()
         Assert.Equal("C:\Program Files\Microsoft Games\Halo Custom Edition\data", openedAt)
-        Assert.Equal(openedAt, f.TextBox1.Text)
+        Assert.Equal("C:\data", f.TextBox1.Text)
         f.Close()
     End Sub
 
@@ -47,8 +49,10 @@ Public Class SP33DtoolTests
     End Function
 
     <Theory>
-    <InlineData("Bitmaps", "C:\data\levels", "", "", "tool.exe bitmaps C:\data\levels\bitmaps")>
-    <InlineData("Lightmaps", "lvl", "a", "8", "tool lightmaps lvl a 0.8")>
+    <InlineData("Bitmaps", "C:\Program Files\data", "", "", "tool.exe bitmaps ""C:\Program Files\data\bitmaps""")>
+    <InlineData("Lightmaps", "lvl", "a", "8", "tool lightmaps ""lvl"" a 0.8")>
+    <InlineData("HUD-Messages", "C:\data", "a30", "", "tool.exe hud-messages ""C:\data"" ""a30""")>
+    <InlineData("Merge-Scenery", "C:\data", "a30", "b30", "tool merge-Scenery ""a30"" ""b30""")>
     Public Sub RunCommandWritesTheBatchFileAndStartsIt(ByVal command As String, ByVal dir As String, ByVal second As String, ByVal third As String, ByVal line As String)
         Dim started As String = RecordingStarts()
         Dim f As Form1 = Shown(command)

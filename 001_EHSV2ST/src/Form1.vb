@@ -13,9 +13,10 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         If ComboBox1.Text = "Bitmaps" Then
-            ' The chosen folder gets "\bitmaps" appended. For example, C:\data\levels gives
-            ' "tool.exe bitmaps C:\data\levels\bitmaps".
-            RichTextBox1.Text = "tool.exe bitmaps " + TextBox1.Text + "\bitmaps"
+            ' The chosen folder gets "\bitmaps" appended and is quoted, as each path below is, so a
+            ' path with spaces stays one argument. For example, C:\data\levels gives
+            ' "tool.exe bitmaps "C:\data\levels\bitmaps"".
+            RichTextBox1.Text = "tool.exe bitmaps """ + TextBox1.Text + "\bitmaps"""
             sfd.Filter = "bat files (*.bat)|*.bat"
             ' This overwrites EHSV2SP33Dtool.bat in the current working directory on every run.
             ' The save must come before the start below, which launches that file by name without
@@ -25,28 +26,28 @@ Public Class Form1
         End If
 
         If ComboBox1.Text = "Build-Cache-File" Then
-            RichTextBox1.Text = "tool.exe build-cache-file " + TextBox1.Text
+            RichTextBox1.Text = "tool.exe build-cache-file """ + TextBox1.Text + """"
             sfd.Filter = "bat files (*.bat)|*.bat"
             RichTextBox1.SaveFile("EHSV2SP33Dtool.bat", RichTextBoxStreamType.PlainText)
             Process.Start("EHSV2SP33Dtool")
         End If
 
         If ComboBox1.Text = "Collision-Geometry" Then
-            RichTextBox1.Text = "tool.exe collision-geometry " + TextBox1.Text
+            RichTextBox1.Text = "tool.exe collision-geometry """ + TextBox1.Text + """"
             sfd.Filter = "bat files (*.bat)|*.bat"
             RichTextBox1.SaveFile("EHSV2SP33Dtool.bat", RichTextBoxStreamType.PlainText)
             Process.Start("EHSV2SP33Dtool")
         End If
 
         If ComboBox1.Text = "HUD-Messages" Then
-            RichTextBox1.Text = "tool.exe hud-messages " + TextBox1.Text
+            RichTextBox1.Text = "tool.exe hud-messages """ + TextBox1.Text + """ """ + TextBox2.Text + """"
             sfd.Filter = "bat files (*.bat)|*.bat"
             RichTextBox1.SaveFile("EHSV2SP33Dtool.bat", RichTextBoxStreamType.PlainText)
             Process.Start("EHSV2SP33Dtool")
         End If
 
         If ComboBox1.Text = "Import-Device-Defaults" Then
-            RichTextBox1.Text = "tool.exe import-device-defaults " + TextBox1.Text
+            RichTextBox1.Text = "tool.exe import-device-defaults """ + TextBox1.Text + """ """ + TextBox2.Text + """"
             sfd.Filter = "bat files (*.bat)|*.bat"
             RichTextBox1.SaveFile("EHSV2SP33Dtool.bat", RichTextBoxStreamType.PlainText)
             Process.Start("EHSV2SP33Dtool")
@@ -54,31 +55,30 @@ Public Class Form1
 
         If ComboBox1.Text = "Lightmaps" Then
             ' TextBox3 holds only the digits after "0.", which Label6 shows beside it. For
-            ' example, Threshold "a" and Quality "8" give "tool lightmaps <dir> a 0.8".
-            RichTextBox1.Text = ("tool lightmaps " + TextBox1.Text + " " + TextBox2.Text + " 0." + TextBox3.Text)
+            ' example, Threshold "a" and Quality "8" give "tool lightmaps "<dir>" a 0.8".
+            RichTextBox1.Text = ("tool lightmaps """ + TextBox1.Text + """ " + TextBox2.Text + " 0." + TextBox3.Text)
             sfd.Filter = "bat files (*.bat)|*.bat"
             RichTextBox1.SaveFile("EHSV2SP33Dtool.bat", RichTextBoxStreamType.PlainText)
             Process.Start("EHSV2SP33Dtool")
         End If
 
         If ComboBox1.Text = "Merge-Scenery" Then
-            ' TextBox1 is hidden for this command but its last text is still included, ahead of
-            ' Source and Destination.
-            RichTextBox1.Text = ("tool merge-Scenery " + TextBox1.Text + " " + TextBox2.Text + " " + TextBox3.Text)
+            ' Only Source and Destination: TextBox1 is hidden for this command.
+            RichTextBox1.Text = ("tool merge-Scenery """ + TextBox2.Text + """ """ + TextBox3.Text + """")
             sfd.Filter = "bat files (*.bat)|*.bat"
             RichTextBox1.SaveFile("EHSV2SP33Dtool.bat", RichTextBoxStreamType.PlainText)
             Process.Start("EHSV2SP33Dtool")
         End If
 
         If ComboBox1.Text = "Model" Then
-            RichTextBox1.Text = "tool model " + TextBox1.Text
+            RichTextBox1.Text = "tool model """ + TextBox1.Text + """"
             sfd.Filter = "bat files (*.bat)|*.bat"
             RichTextBox1.SaveFile("EHSV2SP33Dtool.bat", RichTextBoxStreamType.PlainText)
             Process.Start("EHSV2SP33Dtool")
         End If
 
         If ComboBox1.Text = "Physics" Then
-            RichTextBox1.Text = "tool.exe physics " + TextBox1.Text
+            RichTextBox1.Text = "tool.exe physics """ + TextBox1.Text + """"
             sfd.Filter = "bat files (*.bat)|*.bat"
             RichTextBox1.SaveFile("EHSV2SP33Dtool.bat", RichTextBoxStreamType.PlainText)
             Process.Start("EHSV2SP33Dtool")
@@ -86,14 +86,14 @@ Public Class Form1
 
         If ComboBox1.Text = "Sounds" Then
             ' The trailing "xbox 0" is fixed, so this command shows no extra fields.
-            RichTextBox1.Text = "tool.exe sounds " + TextBox1.Text + " xbox 0"
+            RichTextBox1.Text = "tool.exe sounds """ + TextBox1.Text + """ xbox 0"
             sfd.Filter = "bat files (*.bat)|*.bat"
             RichTextBox1.SaveFile("EHSV2SP33Dtool.bat", RichTextBoxStreamType.PlainText)
             Process.Start("EHSV2SP33Dtool")
         End If
 
         If ComboBox1.Text = "Structure" Then
-            RichTextBox1.Text = "tool structure " + TextBox1.Text
+            RichTextBox1.Text = "tool structure """ + TextBox1.Text + """"
             sfd.Filter = "bat files (*.bat)|*.bat"
             RichTextBox1.SaveFile("EHSV2SP33Dtool.bat", RichTextBoxStreamType.PlainText)
             Process.Start("EHSV2SP33Dtool")
@@ -103,7 +103,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Each branch sets the visibility of every extra label and box. Selections with no branch,
-    ''' such as Physics or Structure, keep whatever layout the previous selection left.
+    ''' such as Windows-Font, keep whatever layout the previous selection left.
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
@@ -266,7 +266,7 @@ Public Class Form1
             TextBox2.Show()
         End If
 
-        If ComboBox1.Text = "Model" Then
+        If ComboBox1.Text = "Model" Or ComboBox1.Text = "Physics" Or ComboBox1.Text = "Structure" Then
 
             TextBox1.Show()
             Label2.Text = "Directory:"
@@ -303,13 +303,12 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Presetting the path makes the dialog open at this folder.
         FolderBrowserDialog1.SelectedPath = "C:\Program Files\Microsoft Games\Halo Custom Edition\data"
-        FolderBrowserDialog1.ShowDialog()
-
-        ' On Cancel, SelectedPath keeps the preset or previous path, and it is copied into
-        ' TextBox1 all the same.
-        Dim G As String
-        G = FolderBrowserDialog1.SelectedPath
-        TextBox1.Text = G
+        ' On Cancel, TextBox1 keeps what it held.
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            Dim G As String
+            G = FolderBrowserDialog1.SelectedPath
+            TextBox1.Text = G
+        End If
 
 
     End Sub
