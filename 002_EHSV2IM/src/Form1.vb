@@ -28,8 +28,8 @@ Partial Public Class Form1
             'The track position advances by 25 on every tick of the timer
             TrackPosition = TrackPosition + 25
 
-            'If the track position is greater than 100
-            If TrackPosition > 100 Then
+            'If the track position is greater than the track length
+            If TrackPosition > TrackLength Then
 
                 'then stop ie end of song
                 Timer1.Stop()
