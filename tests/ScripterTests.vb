@@ -232,6 +232,19 @@ Public Class ScripterTests
         f.Close()
     End Sub
 
+    <Theory>
+    <InlineData("Button1")>
+    <InlineData("Button2")>
+    Public Sub FixThatMayNotDeleteSapienConfigShowsTheErrorInstead(ByVal button As String)
+        Dialogs.InNewFolder()
+        Directory.CreateDirectory("C:\Program Files\Microsoft Games\Halo Custom Edition\sapien.config")
+        Dim f As Form76 = Shown(Of Form76)()
+        Dim d As New Dialogs()
+        DirectCast(f.Controls(button), Button).PerformClick()
+        Assert.Contains("denied", d.Message)
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub SerialKeyWindowShowsTheKeyAndCloses()
         Dim f As Form79 = Shown(Of Form79)()
