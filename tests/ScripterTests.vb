@@ -216,16 +216,17 @@ Public Class ScripterTests
         End Using
     End Sub
 
+    Private Const SapienConfig As String = "C:\Program Files\Microsoft Games\Halo Custom Edition\sapien.config"
+
     <Theory>
     <InlineData("Button1", "Sapien/ToolHelper successfully fixed!")>
     <InlineData("Button2", "Guerilla/TagBuilder's successfully fixed!")>
     Public Sub FixDeletesSapienConfigThenSaysSo(ByVal button As String, ByVal message As String)
-        Dim config As String = "C:\Program Files\Microsoft Games\Halo Custom Edition\sapien.config"
         Dialogs.InNewFolder()
-        File.WriteAllText(config, "")
+        File.WriteAllText(SapienConfig, "")
         Dim f As Form76 = Shown(Of Form76)()
         Dim configLeftAtMessage As Boolean = True
-        Dim d As New Dialogs(Sub(box) configLeftAtMessage = File.Exists(config))
+        Dim d As New Dialogs(Sub(box) configLeftAtMessage = File.Exists(SapienConfig))
         DirectCast(f.Controls(button), Button).PerformClick()
         Assert.Equal(message, d.Message)
         Assert.False(configLeftAtMessage)
@@ -237,7 +238,7 @@ Public Class ScripterTests
     <InlineData("Button2")>
     Public Sub FixThatMayNotDeleteSapienConfigShowsTheErrorInstead(ByVal button As String)
         Dialogs.InNewFolder()
-        Directory.CreateDirectory("C:\Program Files\Microsoft Games\Halo Custom Edition\sapien.config")
+        Directory.CreateDirectory(SapienConfig)
         Dim f As Form76 = Shown(Of Form76)()
         Dim d As New Dialogs()
         DirectCast(f.Controls(button), Button).PerformClick()
