@@ -305,9 +305,7 @@ Public Class Form1
         FolderBrowserDialog1.SelectedPath = "C:\Program Files\Microsoft Games\Halo Custom Edition\data"
         ' On Cancel, TextBox1 keeps what it held.
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
-            Dim G As String
-            G = FolderBrowserDialog1.SelectedPath
-            TextBox1.Text = G
+            TextBox1.Text = FolderBrowserDialog1.SelectedPath
         End If
 
 
